@@ -104,7 +104,7 @@ Public Class frmMain
         About.ShowDialog()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, ExitToolStripMenuItem.Click
         End
     End Sub
 
