@@ -82,7 +82,7 @@ Partial Class frmMain
         '
         'dlgOpen
         '
-        Me.dlgOpen.DefaultExt = "JPEG Image (.jpg)|*.jpg"
+        Me.dlgOpen.Filter = "JPEG Image (.jpg)|*.jpg"
         Me.dlgOpen.RestoreDirectory = True
         Me.dlgOpen.SupportMultiDottedExtensions = True
         '
