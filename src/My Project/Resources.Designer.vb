@@ -12,8 +12,6 @@ Namespace My.Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-
         '''<summary>
         '''  Returns the cached ResourceManager instance used by this class.
         '''</summary>
@@ -27,29 +25,16 @@ Namespace My.Resources
             End Get
         End Property
 
-        '''<summary>
-        '''  Overrides the current thread's CurrentUICulture property for all
-        '''  resource lookups using this strongly typed resource class.
-        '''</summary>
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set(ByVal value As Global.System.Globalization.CultureInfo)
-                resourceCulture = value
-            End Set
-        End Property
-
         Friend ReadOnly Property about_alc() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("about_alc", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("about_alc")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property banner() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("banner", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("banner")
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
