@@ -32,8 +32,7 @@ Public Class frmMain
 
         Catch ex As Exception
             MsgBox("Failed" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Failed")
-            ' Restore shows its own message box, so a failed apply shows two. It also deletes the
-            ' whole oobe\info tree, not just the copied image.
+            ' Restore shows its own message box, so a failed apply shows two.
             Restore()
         End Try
 
@@ -43,10 +42,8 @@ Public Class frmMain
         Try
             Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\Background", "OEMBackground", 0, RegistryValueKind.DWord)
 
-            If Directory.Exists(systemdir & "\oobe\info") = True Then
-                ' The delete is recursive and removes every file under info, including ones this
-                ' program did not create.
-                Directory.Delete(systemdir & "\oobe\info", True)
+            If File.Exists(systemdir & "\oobe\info\backgrounds\backgroundDefault.jpg") = True Then
+                File.Delete(systemdir & "\oobe\info\backgrounds\backgroundDefault.jpg")
             End If
             MsgBox("LogonUI Background has been Restored Successfully!", MsgBoxStyle.OkOnly, "Successfully")
 

@@ -113,18 +113,21 @@ Public Class FrmMainTests
         Dim titles = Answer(Sub() Raise(f.btnApply, "OnClick", EventArgs.Empty)).Select(Function(b) b.Text)
         Assert.Equal({"Failed", "Successfully"}, titles)
         Assert.Equal(0, Registry.GetValue(BackgroundKey, "OEMBackground", Nothing))
-        Assert.False(Directory.Exists(Path.Combine(root, "system32", "oobe", "info")))
+        Assert.False(File.Exists(Copied()))
     End Sub
 
     <Fact>
-    Public Sub RevertClearsTheFlagAndRemovesTheImage()
+    Public Sub RevertClearsTheFlagAndRemovesOnlyTheImage()
         Dim f As frmMain = NewMain()
         Choose(f, NewJpg("chosen.jpg"))
         Answer(Sub() Raise(f.btnApply, "OnClick", EventArgs.Empty))
         Assert.True(File.Exists(Copied()))
+        Dim other As String = Path.Combine(root, "system32", "oobe", "info", "other.xml")
+        File.WriteAllText(other, "not the program's")
         Assert.Equal({"Successfully: LogonUI Background has been Restored Successfully!"}, Notes(Answer(Sub() Raise(f.btnRestore, "OnClick", EventArgs.Empty))))
         Assert.Equal(0, Registry.GetValue(BackgroundKey, "OEMBackground", Nothing))
-        Assert.False(Directory.Exists(Path.Combine(root, "system32", "oobe", "info")))
+        Assert.False(File.Exists(Copied()))
+        Assert.True(File.Exists(other))
     End Sub
 
     <Fact>
