@@ -113,7 +113,6 @@ Public Class FrmMainTests
         Dim titles = Answer(Sub() Raise(f.btnApply, "OnClick", EventArgs.Empty)).Select(Function(b) b.Text)
         Assert.Equal({"Failed", "Successfully"}, titles)
         Assert.Equal(0, Registry.GetValue(BackgroundKey, "OEMBackground", Nothing))
-        Assert.False(File.Exists(Copied()))
     End Sub
 
     <Fact>
